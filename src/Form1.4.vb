@@ -642,7 +642,7 @@ Partial Public Class Form1
         Dim Grid2ColStyle5 As New DataGridTextBoxColumn
         With Grid2ColStyle5
             .HeaderText = "Original Date"
-            .MappingName = "ReqDate"
+            .MappingName = "OrigDate"
             .Width = 80
             .Alignment = HorizontalAlignment.Center
             .ReadOnly = True

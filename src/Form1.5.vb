@@ -246,6 +246,30 @@ Partial Public Class Form1
         FileClose(ofile)
     End Sub
 
+    ''' <summary>
+    ''' Reads the 24 lines of Options.ini, first writing the defaults when there is none. Each line
+    ''' is split after its first "=": the label with its padding and the "=" goes to OptionLabels,
+    ''' the rest to OptionVal, so OptionsWriteToFile writes the same lines back.
+    ''' </summary>
+    Private Sub LoadOptions()
+        Dim ofile As Integer
+        Dim i As Integer
+        Dim line1 As String
+
+        If Dir(CurrentDir & "\Options.ini") = "" Then
+            BuildOptions()
+        End If
+
+        ofile = FreeFile()
+        FileOpen(ofile, CurrentDir & "\Options.ini", OpenMode.Input)
+        For i = 0 To 23
+            line1 = LineInput(ofile)
+            OptionLabels(i) = Microsoft.VisualBasic.Left(line1, InStr(line1, "="))
+            OptionVal(i) = Mid(line1, InStr(line1, "=") + 1)
+        Next
+        FileClose(ofile)
+    End Sub
+
     Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         'assure we have the proper directory set after all the crystal report calls
         ChDir(CurrentDir)
