@@ -114,6 +114,9 @@ Partial Public Class Form1
         UpdateLDP()
         OleDbDataAdapter1.Update(DsRequests1)
         OleDbDataAdapter4.Update(Answered1)
+        ' The grid is repainted so the new counts and dates show: Mono's grid repaints a row
+        ' changed in code only while that row is being edited.
+        DataGrid1.Refresh()
     End Sub
 
     Private Sub MenuItemExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemExport.Click
