@@ -42,10 +42,10 @@ Public Class AddRequest1
         NewTopic = ComboBoxTopic.Text
         NewPriority = ChkBoxPriority.Checked
         AddReqReturn = 1
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -58,6 +58,6 @@ Public Class Import
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -22,15 +22,15 @@ Public Class PrayNow
 
     Private Sub btnPrayed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrayed.Click
         BulletYes = 1
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnPrayNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrayNow.Click
         PrayNowResult = 1
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnLater_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLater.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class
