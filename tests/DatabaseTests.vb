@@ -32,8 +32,8 @@ Public Class DatabaseTests
     ''' </summary>
     <Fact>
     Public Sub MissingDatabaseIsReportedAndTheProgramEnds()
-        Dim emptyFolder As String = Path.Combine(Path.GetTempPath(), "pcpray-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(emptyFolder)
+        Dim emptyFolder As String = NewDataFolder()
+        File.Delete(Path.Combine(emptyFolder, "PCPray.mdb"))
         Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PCPrayVersion10.exe") & """")
         start.WorkingDirectory = emptyFolder
         start.UseShellExecute = False
