@@ -457,10 +457,6 @@ Partial Public Class Form1
         '
         Me.Timer1.SynchronizingObject = Me
         '
-        'PrintDocument1
-        '
-        Me.PrintDocument1.DocumentName = "PC Prayer Reminder"
-        '
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(8, 10)
@@ -477,6 +473,7 @@ Partial Public Class Form1
         Me.ComboBoxView.Name = "ComboBoxView"
         Me.ComboBoxView.Size = New System.Drawing.Size(160, 21)
         Me.ComboBoxView.TabIndex = 1
+        Me.ComboBoxView.Text = "Prayer Requests"
         '
         'Label2
         '
