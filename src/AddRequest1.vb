@@ -46,6 +46,6 @@ Public Class AddRequest1
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.DialogResult = DialogResult.OK
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

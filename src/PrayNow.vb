@@ -20,6 +20,9 @@ Public Class PrayNow
         End If
     End Sub
 
+    ''' <summary>
+    ''' Setting DialogResult ends ShowDialog and hides the form, which is kept for the next tick.
+    ''' </summary>
     Private Sub btnPrayed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrayed.Click
         BulletYes = 1
         Me.DialogResult = DialogResult.OK
@@ -31,6 +34,6 @@ Public Class PrayNow
     End Sub
 
     Private Sub btnLater_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLater.Click
-        Me.DialogResult = DialogResult.OK
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

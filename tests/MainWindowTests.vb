@@ -187,9 +187,10 @@ Public Class MainWindowTests
                 Dim about As About = PCPray_Version_1_0.PCPray.frmAbout
                 about.Licbtn.PerformClick()
                 about.Supbtn.PerformClick()
-                windows.Add(main.MenuItemHelp, PCPray_Version_1_0.PCPray.frmLicense)
-                windows.Add(main.MenuItemWeb, PCPray_Version_1_0.PCPray.frmSupport)
-                For Each window As Form In windows.Values
+                Dim opened As New List(Of Form)(windows.Values)
+                opened.Add(PCPray_Version_1_0.PCPray.frmLicense)
+                opened.Add(PCPray_Version_1_0.PCPray.frmSupport)
+                For Each window As Form In opened
                     Assert.True(window.Visible, window.Text)
                     Click(window, "OK")
                     Assert.False(window.Visible, window.Text)
