@@ -20,6 +20,7 @@ Partial Public Class Form1
             OleDbDataAdapter1.Fill(DsRequests1)
         Catch
             MsgBox("PC Prayer Reminder cannot find the Prayer Database. Check the Database.Txt file on your Installation CD for instructions", 16)
+            DisposeofIcon()
             End
         End Try
         '----------------------------------------------------------------
