@@ -22,7 +22,7 @@ Public Class Export
     End Sub
 
     Private Sub ReadMailInfo()
-        Dim sLines(5) As String
+        Dim sLines() As String = {"", "", "", "", "", ""}
         Dim i As Integer
         Dim iFileNumber As Integer = FreeFile()
 

@@ -26,6 +26,16 @@ Public Class ExportImportTests
                                          End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Sends from the Export window, answers the message that follows and closes the window.
+    ''' </summary>
+    Private Sub SendAndClose(ByVal main As Form1, ByVal sendTo As String)
+        Export(main, sendTo, "Send")
+        AnswerOK("Export")
+        Answer("Export Prayer Requests", Sub(dialog) Click(dialog, "Close"))
+        Run(Sub() main.MenuItemExport.PerformClick())
+    End Sub
+
     <Fact>
     Public Sub ExportSendsTheRequestsThroughTheMailServer()
         Dim main As Form1 = StartWithMailSetup()
@@ -33,10 +43,7 @@ Public Class ExportImportTests
         Dim mail As String = Nothing
         mailServer.Start()
         Dim serving As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() mail = ReceiveOneMail(mailServer))
-        Export(main, "friend@example.org", "Send")
-        AnswerOK("Export")
-        Answer("Export Prayer Requests", Sub(dialog) Click(dialog, "Close"))
-        Run(Sub() main.MenuItemExport.PerformClick())
+        SendAndClose(main, "friend@example.org")
         Assert.True(serving.Wait(10000))
         mailServer.Stop()
         Assert.Equal({"The prayer requests were sent to friend@example.org"}, Messages.ToArray())
@@ -65,11 +72,46 @@ Public Class ExportImportTests
     <Fact>
     Public Sub ExportWithoutAnAddressAsksForOne()
         Dim main As Form1 = StartWithMailSetup()
-        Export(main, " ", "Send")
-        AnswerOK("Export")
-        Answer("Export Prayer Requests", Sub(dialog) Click(dialog, "Close"))
-        Run(Sub() main.MenuItemExport.PerformClick())
+        SendAndClose(main, " ")
         Assert.Equal({"Please type the email address to send the prayer requests to."}, Messages.ToArray())
+        Run(Sub() main.Hide())
+    End Sub
+
+    ''' <summary>
+    ''' Before Mail Setup has been used there is no PCMail.ini: the message holds just the
+    ''' requests, and Send, with no server named, reports its failure.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportBeforeMailSetupComposesTheRequestsAlone()
+        Dim main As Form1 = StartProgram()
+        SendAndClose(main, "friend@example.org")
+        Assert.Equal(vbCrLf & vbCrLf & "Healing for Grandmother" & vbCrLf & "Wisdom for our pastor" & vbCrLf & "A new job for Tom" & vbCrLf & vbCrLf & vbCrLf & vbCrLf, PCPray_Version_1_0.PCPray.frmExport.TxtBoxMessage.Text)
+        Assert.StartsWith("The prayer requests could not be sent: ", Assert.Single(Messages))
+        Run(Sub() main.Hide())
+    End Sub
+
+    <Fact>
+    Public Sub MailSetupSaveWritesTheSixLinesAndCancelKeepsThem()
+        Dim main As Form1 = StartProgram()
+        Dim setup As MailSetup = PCPray_Version_1_0.PCPray.frmMailSetup
+        Dim typed As String() = {"mail.example.org", "me@example.org", "Pray with us", "Please pray:", "Thank you.", "Ann"}
+        Answer("Export and Email Configuration", Sub(dialog)
+                                                     setup.TxtBoxSMTP.Text = typed(0)
+                                                     setup.TxtBoxAddr.Text = typed(1)
+                                                     setup.TxtBoxSubject.Text = typed(2)
+                                                     setup.RTxtBoxLine1.Text = typed(3)
+                                                     setup.RTxtBoxLine2.Text = typed(4)
+                                                     setup.TxtBoxClose.Text = typed(5)
+                                                     Click(dialog, "Save")
+                                                 End Sub)
+        Run(Sub() main.MenuItemMailSetup.PerformClick())
+        Assert.Equal(typed, File.ReadAllLines(Path.Combine(Folder(), "PCMail.ini")))
+        Answer("Export and Email Configuration", Sub(dialog)
+                                                     setup.TxtBoxSMTP.Text = "other.example.org"
+                                                     Click(dialog, "Cancel")
+                                                 End Sub)
+        Run(Sub() main.MenuItemMailSetup.PerformClick())
+        Assert.Equal(typed, File.ReadAllLines(Path.Combine(Folder(), "PCMail.ini")))
         Run(Sub() main.Hide())
     End Sub
 
