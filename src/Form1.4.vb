@@ -66,7 +66,9 @@ Partial Public Class Form1
         End If
 
         SetupGrid1(DataGrid1)
+        DataGrid1.DataSource = DataViewReq
         SetupGrid2(DataGrid2)
+        DataGrid2.DataSource = DataViewAns
         SetTimerOption()
 
         ' The grids must be set up before the current cell is placed.

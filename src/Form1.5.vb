@@ -44,10 +44,12 @@ Partial Public Class Form1
         Dim StrDate As String
         Dim ARow As DataRow
         With DataGrid1
-            ' Moving the current cell ends any edit in progress, so a box ticked just before this
-            ' call reaches the row before it is read.
+            ' Moving the current cell ends any edit in progress, and ending the current row's edit
+            ' saves it even when the cell stays in that row, so a box ticked just before this call
+            ' reaches the row before it is read.
             .CurrentCell = New DataGridCell(0, -1)
         End With
+        BindingContext(DataViewReq).EndCurrentEdit()
         DRow = tblRequest.Rows(0)
 
         'Get all the checked prayer requests

@@ -495,7 +495,6 @@ Partial Public Class Form1
         '
         Me.DataGrid1.CaptionText = "Prayer Requests"
         Me.DataGrid1.DataMember = ""
-        Me.DataGrid1.DataSource = Me.DataViewReq
         Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid1.Location = New System.Drawing.Point(8, 36)
         Me.DataGrid1.Name = "DataGrid1"
@@ -506,7 +505,6 @@ Partial Public Class Form1
         '
         Me.DataGrid2.CaptionText = "Answered Prayers"
         Me.DataGrid2.DataMember = ""
-        Me.DataGrid2.DataSource = Me.DataViewAns
         Me.DataGrid2.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid2.Location = New System.Drawing.Point(8, 36)
         Me.DataGrid2.Name = "DataGrid2"

@@ -66,18 +66,25 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The first request's Prayed box, the grid's current cell at the start, is ticked by a click
+    ''' on it; Update keeps the focus in the grid, so the row's edit is still open.
+    ''' </summary>
     <Fact>
-    Public Sub PrayedAndUpdateCountsThePrayer()
+    Public Sub PrayedTickedInTheGridAndUpdateCountsThePrayer()
         Dim main As Form1 = StartProgram()
         Run(Sub()
-                main.DsRequests1.Tables(0).Rows(1)("PrayChk") = True
+                Assert.Equal(New DataGridCell(0, 0), main.DataGrid1.CurrentCell)
+                Dim cell As Drawing.Rectangle = main.DataGrid1.GetCellBounds(0, 0)
+                Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+                GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.DataGrid1, {press})
                 main.btnUpdate.PerformClick()
                 Assert.Equal("Prayed This Session: 1", main.StatBarPanel5.Text)
-                Assert.False(CBool(main.DsRequests1.Tables(0).Rows(1)("PrayChk")))
+                Assert.False(CBool(main.DsRequests1.Tables(0).Rows(0)("PrayChk")))
                 main.Hide()
             End Sub)
-        Assert.Equal(1L, Query(Folder(), "SELECT PCount FROM Requests WHERE RequestID = 2"))
-        Assert.Equal(DateString, Query(Folder(), "SELECT LastDatePray FROM Requests WHERE RequestID = 2"))
+        Assert.Equal(1L, Query(Folder(), "SELECT PCount FROM Requests WHERE RequestID = 1"))
+        Assert.Equal(DateString, Query(Folder(), "SELECT LastDatePray FROM Requests WHERE RequestID = 1"))
     End Sub
 
     <Fact>
