@@ -50,7 +50,7 @@ Partial Public Class Form1
             .CurrentCell = New DataGridCell(0, -1)
         End With
         BindingContext(DataViewReq).EndCurrentEdit()
-        DRow = tblRequest.Rows(0)
+        If tblRequest.Rows.Count > 0 Then DRow = tblRequest.Rows(0)
 
         'Get all the checked prayer requests
         For Each DRow In tblRequest.Rows
@@ -75,7 +75,7 @@ Partial Public Class Form1
         OleDbDataAdapter1.Fill(DsRequests1)
 
         'Now get the answered ones and move them to answers database
-        DRow2 = tblRequest.Rows(0)
+        If tblRequest.Rows.Count > 0 Then DRow2 = tblRequest.Rows(0)
 
         ' Rows loaded by Fill are unchanged, so Delete only marks them. The collection being
         ' enumerated keeps its size.
