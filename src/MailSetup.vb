@@ -35,15 +35,15 @@ Public Class MailSetup
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim iFileNumber As Integer = FreeFile()
-        ' Output mode replaces the whole file. A line break inside any box's text would shift
-        ' later fields on the next load.
+        ' Output mode replaces the whole file. The boxes that can hold line breaks have their
+        ' lines joined with spaces, so each field stays on one line for the next load.
         FileOpen(iFileNumber, CurrentDir & "\PCMail.ini", OpenMode.Output)
 
         PrintLine(iFileNumber, TxtBoxSMTP.Text)
         PrintLine(iFileNumber, TxtBoxAddr.Text)
-        PrintLine(iFileNumber, TxtBoxSubject.Text)
-        PrintLine(iFileNumber, RTxtBoxLine1.Text)
-        PrintLine(iFileNumber, RTxtBoxLine2.Text)
+        PrintLine(iFileNumber, Join(TxtBoxSubject.Lines, " "))
+        PrintLine(iFileNumber, Join(RTxtBoxLine1.Lines, " "))
+        PrintLine(iFileNumber, Join(RTxtBoxLine2.Lines, " "))
         PrintLine(iFileNumber, TxtBoxClose.Text)
 
         FileClose(iFileNumber)

@@ -99,7 +99,8 @@ Public Class ExportImportTests
                                                      setup.TxtBoxSMTP.Text = typed(0)
                                                      setup.TxtBoxAddr.Text = typed(1)
                                                      setup.TxtBoxSubject.Text = typed(2)
-                                                     setup.RTxtBoxLine1.Text = typed(3)
+                                                     ' A line break typed in a box is saved as a space.
+                                                     setup.RTxtBoxLine1.Text = "Please" & vbLf & "pray:"
                                                      setup.RTxtBoxLine2.Text = typed(4)
                                                      setup.TxtBoxClose.Text = typed(5)
                                                      Click(dialog, "Save")
