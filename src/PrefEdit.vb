@@ -122,18 +122,20 @@ Public Class PrefEdit
         Return Nothing
     End Function
 
-    Public Function ColorEditor() As Type
-        ColorDialog1.ShowDialog()
+    Public Function ColorEditor() As Boolean
+        ' Cancel returns False and leaves the colour values as they were, so the caller paints and
+        ' stores nothing.
+        If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
         ' Color channels are bytes, so these values always fall within 0 to 255.
         RVal = ColorDialog1.Color.R
         BVal = ColorDialog1.Color.B
         GVal = ColorDialog1.Color.G
-        Return Nothing
+        Return True
     End Function
 
     Private Sub btnSleep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSleep.Click
         'Sleep Button back color
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         btnSleep.BackColor = FromArgb(255, RVal, GVal, BVal)
         BuildOptString()
         PCPray.OptionVal(3) = txtRGBVal
@@ -141,7 +143,7 @@ Public Class PrefEdit
 
     Private Sub btnAddReq_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddReq.Click
         'Add Request Button Back Color
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         btnAddReq.BackColor = FromArgb(255, RVal, GVal, BVal)
         BuildOptString()
         PCPray.OptionVal(4) = txtRGBVal
@@ -149,7 +151,7 @@ Public Class PrefEdit
 
     Private Sub TxtBoxPraise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtBoxPraise.Click
         'PCP Tools Button Back-Color
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         txtBoxPraise.BackColor = FromArgb(255, RVal, GVal, BVal)
         BuildOptString()
         PCPray.OptionVal(6) = txtRGBVal
@@ -157,7 +159,7 @@ Public Class PrefEdit
 
     Private Sub TxtBoxAns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtBoxAns.Click
         'AnsRequest Button Back-Color
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         txtBoxAns.BackColor = FromArgb(255, RVal, GVal, BVal)
         BuildOptString()
         PCPray.OptionVal(5) = txtRGBVal
@@ -165,7 +167,7 @@ Public Class PrefEdit
 
     Private Sub lblGridVBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblGridVBackColor.Click
         'Grid Background Color Visible Only and Non-Requested Txtboxes
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         lblGridVBackColor.BackColor = FromArgb(255, RVal, GVal, BVal)
         Label8.BackColor = FromArgb(255, RVal, GVal, BVal)
         Label9.BackColor = FromArgb(255, RVal, GVal, BVal)
@@ -175,7 +177,7 @@ Public Class PrefEdit
 
     Private Sub lblGridAltBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblGridAltBackColor.Click
         'Alt bbg color on Grid for Accordian look
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         lblGridAltBackColor.BackColor = FromArgb(255, RVal, GVal, BVal)
         Label10.BackColor = FromArgb(255, RVal, GVal, BVal)
         Label11.BackColor = FromArgb(255, RVal, GVal, BVal)
@@ -260,7 +262,7 @@ Public Class PrefEdit
 
     Private Sub btnMainFrm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainFrm.Click
         'Changes Forms background color and button backcolors
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         lblForm.BackColor = FromArgb(255, RVal, GVal, BVal)
         txtBoxMainFrm.BackColor = FromArgb(255, RVal, GVal, BVal)
         lblView.BackColor = FromArgb(255, RVal, GVal, BVal)
@@ -277,7 +279,7 @@ Public Class PrefEdit
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
         'Export Request Background Color
-        ColorEditor()
+        If Not ColorEditor() Then Exit Sub
         btnExport.BackColor = FromArgb(255, RVal, GVal, BVal)
         BuildOptString()
         PCPray.OptionVal(0) = txtRGBVal

@@ -160,11 +160,15 @@ Public Class MainWindowTests
         Answer("Preferences Editor", Sub(dialog)
                                          prefs.ColorDialog1.Color = System.Drawing.Color.FromArgb(10, 20, 30)
                                          prefs.btnMainFrm.PerformClick()
+                                         Dim sleepColour As String = PCPray_Version_1_0.PCPray.OptionVal(3)
+                                         prefs.btnSleep.PerformClick()
+                                         Assert.Equal(sleepColour, PCPray_Version_1_0.PCPray.OptionVal(3))
                                          prefs.CheckBox1.Checked = True
                                          prefs.CheckBox2.Checked = True
                                          prefs.btnDone.PerformClick()
                                      End Sub)
         AnswerOK("Color")
+        Answer("Color", Sub(dialog) Click(dialog, "Cancel"))
         Run(Sub() main.MenuItemPref.PerformClick())
         Run(Sub()
                 Assert.Equal(System.Drawing.Color.FromArgb(10, 20, 30).ToArgb(), main.BackColor.ToArgb())
