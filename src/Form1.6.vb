@@ -208,7 +208,8 @@ Partial Public Class Form1
 
 
             Catch ex As Exception
-                MessageBox.Show("You have not Selected a Report Type")
+                MessageBox.Show("The report could not be read: " & ex.Message)
+                Exit Sub
             End Try
 
             Try
