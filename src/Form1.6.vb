@@ -194,13 +194,13 @@ Partial Public Class Form1
 
             Try
                 Dim strCurrentDir As String = PCPray.CurrentDir
-                Dim fsFileStsream As FileStream
+                Dim fsFileStream As FileStream
 
-                fsFileStsream = New FileStream(strCurrentDir & "\ReqPrnt.txt", FileMode.Open)
+                fsFileStream = New FileStream(strCurrentDir & "\ReqPrnt.txt", FileMode.Open)
 
-                RichTextBox1.LoadFile(fsFileStsream, RichTextBoxStreamType.PlainText)
+                RichTextBox1.LoadFile(fsFileStream, RichTextBoxStreamType.PlainText)
 
-                fsFileStsream.Close()
+                fsFileStream.Close()
 
                 ' The text comes from the loaded box, so what prints is exactly what FileBuild
                 ' wrote.
