@@ -19,7 +19,7 @@ Partial Public Class Form1
             ' and the other fills never run.
             OleDbDataAdapter1.Fill(DsRequests1)
         Catch
-            MsgBox("PC Prayer Reminder cannot find the Prayer Database. Check the Database.Txt file on your Installation CD for instructions", 16)
+            MsgBox("PC Prayer Reminder cannot find the Prayer Database. Check the Database.Txt file on your Installation CD for instructions", MsgBoxStyle.Critical)
             DisposeofIcon()
             End
         End Try

@@ -39,7 +39,7 @@ Partial Public Class Form1
 
         ' Output mode overwrites any earlier report file. File number 1 must not be open elsewhere
         ' while this runs.
-        FileOpen(1, PCPray.CurrentDir & "\ReqPrnt.txt", OpenMode.Output, -1, -1, -1)
+        FileOpen(1, PCPray.CurrentDir & "\ReqPrnt.txt", OpenMode.Output)
 
         '****************************FILE BUILD STARTS HERE*********************************************
         PrintLine(1, TAB(52), "PC Prayer Reminder")
