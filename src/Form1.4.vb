@@ -740,7 +740,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Function ConvertRGB() As Type
+    Sub ConvertRGB()
 
         ' Mid is 1-based. Each component is read from a fixed three-character slot at characters
         ' 5, 9 and 13, so the stored string must keep that layout. CInt throws on non-numeric
@@ -749,7 +749,7 @@ Partial Public Class Form1
         GVal = CInt(Mid(txtRGBVal, 9, 3))
         BVal = CInt(Mid(txtRGBVal, 13, 3))
 
-    End Function
+    End Sub
 
     Private Sub ColorSetup()
 

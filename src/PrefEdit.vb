@@ -109,9 +109,9 @@ Public Class PrefEdit
     End Sub
 
     ''' <summary>
-    ''' Reads txtRGBVal and writes RVal, GVal and BVal; the return value is always Nothing.
+    ''' Reads txtRGBVal and writes RVal, GVal and BVal.
     ''' </summary>
-    Public Function ConvertRGB() As Type
+    Public Sub ConvertRGB()
         ' Fields sit at fixed places in "255,RRR,GGG,BBB": three characters each, starting at
         ' character 5, 9 and 13. "255,012,200,007" gives R 12, G 200, B 7. Each field must be
         ' zero-padded to three digits. An empty or shorter string leaves Mid with no digits, and
@@ -119,8 +119,7 @@ Public Class PrefEdit
         RVal = CInt(Mid(txtRGBVal, 5, 3))
         GVal = CInt(Mid(txtRGBVal, 9, 3))
         BVal = CInt(Mid(txtRGBVal, 13, 3))
-        Return Nothing
-    End Function
+    End Sub
 
     Public Function ColorEditor() As Boolean
         ' Cancel returns False and leaves the colour values as they were, so the caller paints and
@@ -210,7 +209,7 @@ Public Class PrefEdit
         End If
     End Sub
 
-    Public Function BuildOptString() As Type
+    Public Sub BuildOptString()
         'Chage RVal to StringRVal + GVal to StringGVal + BVal to StringBVal -- to use this output in PCPray.OptionVal()
         'This class also add a "255" in front of the string so that it resembles the ARGB values -- F16 editor will generate its own 255 standard
         Dim StringBVal As String
@@ -256,9 +255,7 @@ Public Class PrefEdit
         End Select
         'Assign the CRGBString of RGB values with the Literal 255
         txtRGBVal = "255," & StringRVal & "," & StringGVal & "," & StringBVal
-
-        Return Nothing
-    End Function
+    End Sub
 
     Private Sub btnMainFrm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainFrm.Click
         'Changes Forms background color and button backcolors
