@@ -509,15 +509,9 @@ Partial Public Class Form1
         Dim rTopic As DataRow
         Dim myTables As DataTableCollection = dsTopic.Tables
         Dim myTable As DataTable = myTables(0)
-        Dim itemcnt As Integer
 
-
-        itemcnt = 0
         For Each rTopic In myTable.Rows
-            Dim ReqTop As Object = rTopic.Item(0)
-            Dim ret As Integer = DGCBoxRequestChoice.Items.Add(ReqTop)
-            Dim retVal As String = ret.ToString
-
+            DGCBoxRequestChoice.Items.Add(rTopic.Item(0))
         Next
 
         'Prayer Count Column Setup   

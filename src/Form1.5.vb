@@ -41,7 +41,6 @@ Partial Public Class Form1
     Private Sub UpdateLDP()
         'This function updates The "Last Date Prayed", increments "Person Prayed", and moves answers
         Dim DRow As DataRow, DRow2 As DataRow
-        Dim StrDate As String
         Dim ARow As DataRow
         With DataGrid1
             ' Moving the current cell ends any edit in progress, and ending the current row's edit
@@ -50,7 +49,6 @@ Partial Public Class Form1
             .CurrentCell = New DataGridCell(0, -1)
         End With
         BindingContext(DataViewReq).EndCurrentEdit()
-        If tblRequest.Rows.Count > 0 Then DRow = tblRequest.Rows(0)
 
         'Get all the checked prayer requests
         For Each DRow In tblRequest.Rows
@@ -62,7 +60,6 @@ Partial Public Class Form1
                     ' TimeString is HH:mm:ss, so 14:05:09 is stored as 1405.
                     DRow("LastTimePray") = Microsoft.VisualBasic.Left(TimeString, 2) & Mid$(TimeString, 4, 2)
                     DRow("PrayChk") = False
-                    StrDate = ""
                     IPrayed += 1
                     FillStatBar()
                 End If
@@ -75,7 +72,6 @@ Partial Public Class Form1
         OleDbDataAdapter1.Fill(DsRequests1)
 
         'Now get the answered ones and move them to answers database
-        If tblRequest.Rows.Count > 0 Then DRow2 = tblRequest.Rows(0)
 
         ' Rows loaded by Fill are unchanged, so Delete only marks them. The collection being
         ' enumerated keeps its size.
@@ -197,26 +193,20 @@ Partial Public Class Form1
     Private Sub OptionsWriteToFile()
         Dim ofile As Integer
         Dim i As Integer
-        Dim Strings As String
-        Dim line1 As String
-        Dim m As Integer
 
         ofile = FreeFile()
-        m = 0
         ' Output mode truncates the file, so every option must be written again.
         FileOpen(ofile, CurrentDir & "\Options.ini", OpenMode.Output, OpenAccess.Write)
         ' The loop writes 24 entries, one per line written by BuildOptions. Each label must
         ' already end with its padding and the equals sign, because the value is appended
         ' directly.
         For i = 0 To 23
-            Strings = OptionLabels(i) & OptionVal(i)
-            PrintLine(ofile, Strings)
+            PrintLine(ofile, OptionLabels(i) & OptionVal(i))
         Next
         FileClose(ofile)
     End Sub
 
     Private Sub BuildOptions()
-        Dim i As Integer
         Dim ofile As Integer
 
         ofile = FreeFile()

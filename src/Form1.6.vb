@@ -15,27 +15,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub FileBuild()
 
-        Dim CountReq As Integer
-        Dim CountAns As Integer
-        Dim f As Boolean
-        Dim ag As Integer = 0
-        Dim CountRow As DataRow = Nothing
-        Dim CountRowAns As DataRow = Nothing
-
-
-        CountReq = tblRequest.Rows.Count
-        CountAns = tblAnswers.Rows.Count
-
-        If CountReq > 0 Then
-            CountRow = tblRequest.Rows(0)
-        End If
-        If CountAns > 0 Then
-            CountRowAns = tblAnswers.Rows(0)
-        End If
+        Dim RequestNum As Integer
+        Dim CountRow As DataRow
+        Dim CountRowAns As DataRow
 
         ' Entry numbers start at 1 and are not reset between the two loops. In the combined report
         ' the answers continue the count, so with 3 requests the first answer is "Request 4".
-        ag = 1
+        RequestNum = 1
 
         ' Output mode overwrites any earlier report file. File number 1 must not be open elsewhere
         ' while this runs.
@@ -54,12 +40,10 @@ Partial Public Class Form1
             For Each CountRow In tblRequest.Rows
                 PrintLine(1, " ")
                 PrintLine(1, "_____________________________________________________________________")
-                TextBox3.Text = "Request " & ag & ": " & CountRow("Request")
+                TextBox3.Text = "Request " & RequestNum & ": " & CountRow("Request")
                 PrintLine(1, TextBox3.Text)
                 ' A null memo prints as "None", because concatenating DBNull would throw.
-                f = IsDBNull(CountRow("ReqMemo"))
-
-                If f = True Then
+                If IsDBNull(CountRow("ReqMemo")) Then
                     TextBox3.Text = "Extended Prayer Request Information: None"
                 Else
                     TextBox3.Text = "Extended Prayer Request Information: " & CountRow("ReqMemo")
@@ -84,18 +68,16 @@ Partial Public Class Form1
                 PrintLine(1, " ", CountRow("ReqDate"), TAB(19), sPriority, TAB(32), CountRow("LastDatePray"), TAB(48), CountRow("PCount"))
 
                 PrintLine(1, " ")
-                ag = ag + 1
+                RequestNum = RequestNum + 1
             Next
 
 
             For Each CountRowAns In tblAnswers.Rows
                 PrintLine(1, " ")
                 PrintLine(1, "_____________________________________________________________________")
-                TextBox3.Text = "Request " & ag & ": " & CountRowAns("Request")
+                TextBox3.Text = "Request " & RequestNum & ": " & CountRowAns("Request")
                 PrintLine(1, TextBox3.Text)
-                f = IsDBNull(CountRowAns("ReqMemo"))
-
-                If f = True Then
+                If IsDBNull(CountRowAns("ReqMemo")) Then
                     TextBox3.Text = "Extended Prayer Request Information: None"
                 Else
                     TextBox3.Text = "Extended Prayer Request Information: " & CountRowAns("ReqMemo")
@@ -110,7 +92,7 @@ Partial Public Class Form1
                 ' literal "True".
                 PrintLine(1, " ", CountRowAns("AnswerDate"), TAB(19), CountRowAns("OrigDate"), TAB(39), CountRowAns("PCount"), TAB(53), "True")
                 PrintLine(1, " ")
-                ag = ag + 1
+                RequestNum = RequestNum + 1
             Next
         ElseIf RequestPrint = 2 Then
             PrintLine(1, TAB(48), "Current Prayer Requests")
@@ -121,11 +103,9 @@ Partial Public Class Form1
             For Each CountRow In tblRequest.Rows
                 PrintLine(1, " ")
                 PrintLine(1, "_____________________________________________________________________")
-                TextBox3.Text = "Request " & ag & ": " & CountRow("Request")
+                TextBox3.Text = "Request " & RequestNum & ": " & CountRow("Request")
                 PrintLine(1, TextBox3.Text)
-                f = IsDBNull(CountRow("ReqMemo"))
-
-                If f = True Then
+                If IsDBNull(CountRow("ReqMemo")) Then
                     TextBox3.Text = "Extended Prayer Request Information: None"
                 Else
                     TextBox3.Text = "Extended Prayer Request Information: " & CountRow("ReqMemo")
@@ -145,7 +125,7 @@ Partial Public Class Form1
                 End If
                 PrintLine(1, " ", CountRow("ReqDate"), TAB(20), sPriority, TAB(33), CountRow("LastDatePray"), TAB(49), CountRow("PCount"))
                 PrintLine(1, " ")
-                ag = ag + 1
+                RequestNum = RequestNum + 1
             Next
         ElseIf RequestPrint = 3 Then
             PrintLine(1, TAB(50), "My Answered Prayers")
@@ -156,11 +136,9 @@ Partial Public Class Form1
             For Each CountRowAns In tblAnswers.Rows
                 PrintLine(1, " ")
                 PrintLine(1, "_____________________________________________________________________")
-                TextBox3.Text = "Request " & ag & ": " & CountRowAns("Request")
+                TextBox3.Text = "Request " & RequestNum & ": " & CountRowAns("Request")
                 PrintLine(1, TextBox3.Text)
-                f = IsDBNull(CountRowAns("ReqMemo"))
-
-                If f = True Then
+                If IsDBNull(CountRowAns("ReqMemo")) Then
                     TextBox3.Text = "Extended Prayer Request Information: None"
                 Else
                     TextBox3.Text = "Extended Prayer Request Information: " & CountRowAns("ReqMemo")
@@ -174,7 +152,7 @@ Partial Public Class Form1
 
                 PrintLine(1, " ", CountRowAns("AnswerDate"), TAB(20), CountRowAns("OrigDate"), TAB(39), CountRowAns("PCount"), TAB(53), "True")
                 PrintLine(1, " ")
-                ag = ag + 1
+                RequestNum = RequestNum + 1
             Next
         Else
             ' The file is still created and closed, holding only the title line.
@@ -193,10 +171,9 @@ Partial Public Class Form1
         If SomethingToPrint Then
 
             Try
-                Dim strCurrentDir As String = PCPray.CurrentDir
                 Dim fsFileStream As FileStream
 
-                fsFileStream = New FileStream(strCurrentDir & "\ReqPrnt.txt", FileMode.Open)
+                fsFileStream = New FileStream(PCPray.CurrentDir & "\ReqPrnt.txt", FileMode.Open)
 
                 RichTextBox1.LoadFile(fsFileStream, RichTextBoxStreamType.PlainText)
 
@@ -214,14 +191,12 @@ Partial Public Class Form1
 
             Try
                 PrintDocument1.DefaultPageSettings = PrintPageSettings
-                Dim strCurrentDir As String = PCPray.CurrentDir
                 StringToPrint = RichTextBox1.Text
                 PrintDialog1.Document = PrintDocument1
-                Dim r As DialogResult = PrintDialog1.ShowDialog
-                If r = Windows.Forms.DialogResult.OK Then
+                If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                     PrintDocument1.Print()
                 End If
-                Kill(strCurrentDir & "\ReqPrnt.txt")
+                Kill(PCPray.CurrentDir & "\ReqPrnt.txt")
             Catch ex As Exception
                 MessageBox.Show("There is a Printing error, Please check your printer")
             End Try
