@@ -167,13 +167,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Dim ScreenHeight As Integer
-        Dim ScreenWidth As Integer
-
-        ScreenWidth = Screen.GetWorkingArea(Me).Width
-        ScreenHeight = Screen.GetWorkingArea(Me).Height
-        MyScrnWidth = ScreenWidth
-        MyScrnHeight = ScreenHeight
+        MyScrnWidth = Screen.GetWorkingArea(Me).Width
+        MyScrnHeight = Screen.GetWorkingArea(Me).Height
         ' Activated fires every time the form regains focus, and FormShow limits the hide-to-tray
         ' step to the first activation.
         If FormShow = 0 Then  'dont let it activate twice
