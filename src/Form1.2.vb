@@ -6,14 +6,14 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Threading
 
 
-Partial    Public Class Form1
-        Inherits System.Windows.Forms.Form
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
 
 
-        ''' <summary>
-        ''' This field is Private, unlike its Friend neighbours, so other classes in the assembly
-        ''' cannot reach this button.
-        ''' </summary>
-        Private WithEvents Sleep As System.Windows.Forms.Button
+    ''' <summary>
+    ''' This field is Private, unlike its Friend neighbours, so other classes in the assembly
+    ''' cannot reach this button.
+    ''' </summary>
+    Private WithEvents Sleep As System.Windows.Forms.Button
 
-    End Class
+End Class

@@ -8,4 +8,4 @@ Imports CrystalDecisions.ReportSource
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    End Class
+End Class
