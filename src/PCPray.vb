@@ -25,11 +25,11 @@ Module PCPray
     Public Timertime As String 'Declaration for Timer function
 
     'public forms to open while last form's mouse is moving
-    Public frmPrayNow As New PrayNow()
     ''' <summary>
     ''' Each form here is built once, when this module is first used. Closing one shown with Show
     ''' disposes it, so callers should hide them instead.
     ''' </summary>
+    Public frmPrayNow As New PrayNow()
     Public frmPraise As New PraiseHelpFrm()
     Public frmPraying As New HowToPrayFrm()
     Public frmKnowGod As New WhatToPrayFrm()
